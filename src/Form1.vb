@@ -102,9 +102,6 @@ Public Class Form1
         With Kumite
             .Label17.Text = Val(.Label17.Text) + crnt
             .PointageRouge.Text = Val(.PointageRouge.Text) + crnt
-            ' The red score is taken from Form2's copy, replacing the sum written on the line
-            ' above.
-            .PointageRouge.Text = Val(Form2.PointageRouge.Text)
             .TextBox8.Text = crntType + " " + crnt.ToString
             .TextBox8.Text = ""
             .TextBox9.Text = ""

@@ -21,4 +21,12 @@ Partial Public Class Form10
     Private flashOn As Boolean = False
     ' ============================================================
 
+    Private Sub Form10_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Me.WindowState = FormWindowState.Maximized
+    End Sub
+
+    Private Sub Form10_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Cursor.Clip = Nothing
+    End Sub
+
 End Class

@@ -17,22 +17,22 @@ Public Class Form15
         ' Charger les données depuis Kumite
             With DataGridView1
                 .AutoGenerateColumns = False
-                .Columns("column2").DataPropertyName = "LabelData"
-                .Columns("column3").DataPropertyName = "TextboxData"
-                .Columns("column25").DataPropertyName = "IpponRData"
-                .Columns("column26").DataPropertyName = "WazaariRData"
-                .Columns("column27").DataPropertyName = "YokoRData"
-                .Columns("column4").DataPropertyName = "PointageData"
-                .Columns("column5").DataPropertyName = "Result11"
-                .Columns("column6").DataPropertyName = "PenaliteR"
-                .Columns("column7").DataPropertyName = "TextboxBleuData"
-                .Columns("column28").DataPropertyName = "IpponBData"
-                .Columns("column29").DataPropertyName = "WazaariBData"
-                .Columns("column30").DataPropertyName = "YokoBData"
-                .Columns("column8").DataPropertyName = "PointageBData"
-                .Columns("column9").DataPropertyName = "Result12"
-                .Columns("column10").DataPropertyName = "PenaliteB"
-                .Columns("column24").DataPropertyName = "Categorie"
+                .Columns("Column2").DataPropertyName = "LabelData"
+                .Columns("Column3").DataPropertyName = "TextboxData"
+                .Columns("Column25").DataPropertyName = "IpponRData"
+                .Columns("Column26").DataPropertyName = "WazaariRData"
+                .Columns("Column27").DataPropertyName = "YokoRData"
+                .Columns("Column4").DataPropertyName = "PointageData"
+                .Columns("Column5").DataPropertyName = "Result11"
+                .Columns("Column6").DataPropertyName = "PenaliteR"
+                .Columns("Column7").DataPropertyName = "TextboxBleuData"
+                .Columns("Column28").DataPropertyName = "IpponBData"
+                .Columns("Column29").DataPropertyName = "WazaariBData"
+                .Columns("Column30").DataPropertyName = "YokoBData"
+                .Columns("Column8").DataPropertyName = "PointageBData"
+                .Columns("Column9").DataPropertyName = "Result12"
+                .Columns("Column10").DataPropertyName = "PenaliteB"
+                .Columns("Column24").DataPropertyName = "Categorie"
             End With
 
             ' The form is looked up by the name "Kumite". If no such form is open, the grid stays
@@ -77,28 +77,28 @@ Public Class Form15
 
         ' Largeurs fixes des colonnes
         Dim widthDict As New Dictionary(Of String, Integer) From {
-        {"column2", 50},  'Tatami
-        {"column3", 150},  'Nom Gagnant(e)
-        {"column25", 40},  'Ippon
-        {"column26", 60},  'Waza-ari
-        {"column27", 40},  'Yoko
-        {"column4", 80},  'Pointage Gagnant(e)
-        {"column5", 100},  'Senshu Gagnant(e)
-        {"column6", 70},  'Pénalité Gagnant(e)
-        {"column7", 150},  'Nom Adversaire
-        {"column28", 40},  'Ippon
-        {"column29", 60},  'Waza-ari
-        {"column30", 40},  'Yoko
-        {"column8", 80},   'Pointage Adversaire
-        {"column9", 100},  'Senshu Adversaire
-        {"column10", 70},  'Pénalité Adversaire
-        {"column24", 120}   'Catégorie
+        {"Column2", 50},  'Tatami
+        {"Column3", 150},  'Nom Gagnant(e)
+        {"Column25", 40},  'Ippon
+        {"Column26", 60},  'Waza-ari
+        {"Column27", 40},  'Yoko
+        {"Column4", 80},  'Pointage Gagnant(e)
+        {"Column5", 100},  'Senshu Gagnant(e)
+        {"Column6", 70},  'Pénalité Gagnant(e)
+        {"Column7", 150},  'Nom Adversaire
+        {"Column28", 40},  'Ippon
+        {"Column29", 60},  'Waza-ari
+        {"Column30", 40},  'Yoko
+        {"Column8", 80},   'Pointage Adversaire
+        {"Column9", 100},  'Senshu Adversaire
+        {"Column10", 70},  'Pénalité Adversaire
+        {"Column24", 120}   'Catégorie
     }
 
         For Each kvp In widthDict
-            ' Keys are lowercase while the columns are named "Column2" and so on. This works
-            ' because column name lookup ignores case. The Contains test skips a key with no
-            ' matching column instead of failing on it.
+            ' Keys are spelled as the designer names the columns, since the look-up may be
+            ' case-sensitive. The Contains test skips a key with no matching column instead of
+            ' failing on it.
             If DataGridView1.Columns.Contains(kvp.Key) Then
                 DataGridView1.Columns(kvp.Key).Width = kvp.Value
             End If

@@ -62,14 +62,14 @@ Public Class Form16
 
         With DataGridView2
             .AutoGenerateColumns = False
-            .Columns("column11").DataPropertyName = "TatData"
-            .Columns("column12").DataPropertyName = "NGData"
-            .Columns("column13").DataPropertyName = "NDGData"
-            .Columns("column14").DataPropertyName = "NKGData"
-            .Columns("column15").DataPropertyName = "NAData"
-            .Columns("column16").DataPropertyName = "NDAData"
-            .Columns("column17").DataPropertyName = "NKAData"
-            .Columns("column18").DataPropertyName = "CatData"
+            .Columns("Column11").DataPropertyName = "TatData"
+            .Columns("Column12").DataPropertyName = "NGData"
+            .Columns("Column13").DataPropertyName = "NDGData"
+            .Columns("Column14").DataPropertyName = "NKGData"
+            .Columns("Column15").DataPropertyName = "NAData"
+            .Columns("Column16").DataPropertyName = "NDAData"
+            .Columns("Column17").DataPropertyName = "NKAData"
+            .Columns("Column18").DataPropertyName = "CatData"
         End With
 
 

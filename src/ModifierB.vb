@@ -24,7 +24,7 @@ Public Class ModifierB
 
         Kumite.Label22.Text = Val(Kumite.Label22.Text) + 1
         Kumite.PointageBleu.Text = Val(Kumite.PointageBleu.Text) + 3
-        Form2.Label9.Text = Kumite.PointageBleu.Text
+        Form2.PointageBleu.Text = Kumite.PointageBleu.Text
         Kumite.TextBox10.Text = "Ippon 3"
 
         Kumite.TextBox11.Text = Kumite.Label27.Text
@@ -48,7 +48,7 @@ Public Class ModifierB
 
         Kumite.Label20.Text = Val(Kumite.Label20.Text) + 1
         Kumite.PointageBleu.Text = Val(Kumite.PointageBleu.Text) + 2
-        Form2.Label9.Text = Kumite.PointageBleu.Text
+        Form2.PointageBleu.Text = Kumite.PointageBleu.Text
         Kumite.TextBox10.Text = "Waza-ari 2"
         Kumite.TextBox11.Text = Kumite.Label27.Text
         Kumite.TextBox10.Text = ""
@@ -72,7 +72,7 @@ Public Class ModifierB
 
         Kumite.Label18.Text = Val(Kumite.Label18.Text) + 1
         Kumite.PointageBleu.Text = Val(Kumite.PointageBleu.Text) + 1
-        Form2.Label9.Text = Kumite.PointageBleu.Text
+        Form2.PointageBleu.Text = Kumite.PointageBleu.Text
         Kumite.TextBox10.Text = "Yuko 1"
         Kumite.TextBox11.Text = Kumite.Label27.Text
         Kumite.TextBox10.Text = ""
@@ -94,7 +94,7 @@ Public Class ModifierB
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Kumite.Label18.Text = Val(Kumite.Label18.Text) + crnt
         Kumite.PointageBleu.Text = Val(Kumite.PointageBleu.Text) + crnt
-        Form2.Label9.Text = Kumite.PointageBleu.Text
+        Form2.PointageBleu.Text = Kumite.PointageBleu.Text
         Kumite.TextBox10.Text = crntType + " " + crnt.ToString()
         Kumite.TextBox11.Text = Kumite.Label27.Text
         Kumite.TextBox10.Text = ""

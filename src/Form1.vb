@@ -39,9 +39,9 @@ Public Class Form1
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         for2 = Form2
         With Kumite
-            ' This compares Label33 with the gap from before the new points are added. The flash
-            ' starts unless Label33 is greater.
-            If Val(.Label33.Text) > Val(.Label43.Text) Then
+            ' This compares Label33 with the gap that the new points give. The flash starts
+            ' unless Label33 is greater.
+            If Val(.Label33.Text) > Math.Abs(Val(.PointageRouge.Text) + 2 - Val(.PointageBleu.Text)) Then
                 .Timerflash.Stop()
             Else
                 .Timerflash.Start()
@@ -70,8 +70,8 @@ Public Class Form1
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         for2 = Form2
         With Kumite
-            ' As with Waza-ari, the check uses the gap from before this score.
-            If Val(.Label33.Text) > Val(.Label43.Text) Then
+            ' As with Waza-ari, the check uses the gap that this score gives.
+            If Val(.Label33.Text) > Math.Abs(Val(.PointageRouge.Text) + 1 - Val(.PointageBleu.Text)) Then
                 .Timerflash.Stop()
             Else
                 .Timerflash.Start()

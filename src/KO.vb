@@ -3,6 +3,7 @@ Public Class KO
     Dim player2 As New Media.SoundPlayer(Path.Combine(Application.StartupPath, "REP\alarme 2.wav"))
     Dim tempsRestant As TimeSpan
     Dim alarmeJouee As Boolean = False
+    Dim chrono As New Stopwatch()
 
     Private Sub KO_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.FormBorderStyle = FormBorderStyle.None
@@ -15,6 +16,7 @@ Public Class KO
         tempsRestant = TimeSpan.FromMinutes(0) ' Convertir la durée en TimeSpan
         tempsRestant = TimeSpan.FromSeconds(10) ' Convertir la durée en secondes en TimeSpan
         Timer1.Interval = 10
+        chrono.Restart()
 
         Timer1.Start()
         alarmeJouee = False
@@ -32,7 +34,8 @@ Public Class KO
 
             End If
         Else
-            tempsRestant = tempsRestant.Subtract(TimeSpan.FromMilliseconds(10))
+            tempsRestant = tempsRestant.Subtract(chrono.Elapsed)
+            chrono.Restart()
             Label1.Text = tempsRestant.ToString("mm\:ss") ' Affiche le temps restant en format minutes:secondes
 
             Label2.Text = (tempsRestant.Milliseconds \ 100).ToString()

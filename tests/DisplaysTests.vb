@@ -9,11 +9,14 @@ Public Class DisplaysTests
                    k.Button4.PerformClick()
                    Dim ko = Ui.Forms.KO
                    Assert.True(ko.Visible)
-                   ko.Timer1.Interval = 1
-                   Dim until = DateTime.Now.AddSeconds(60)
-                   Do While ko.Timer1.Enabled AndAlso DateTime.Now < until
+                   ' The forms timer ticks more coarsely than the 10 ms it is set to: ten seconds
+                   ' must still take ten seconds.
+                   ko.Timer1.Interval = 50
+                   Dim start = DateTime.Now
+                   Do While ko.Timer1.Enabled AndAlso DateTime.Now < start.AddSeconds(20)
                        Ui.Pump(50)
                    Loop
+                   Assert.InRange((DateTime.Now - start).TotalSeconds, 9.5, 11)
                    Assert.Equal("00:00", ko.Label1.Text)
                    Assert.False(ko.Timer1.Enabled)
                End Sub)

@@ -1,7 +1,7 @@
 Public Class DisplaysTests
     <Fact>
     Public Sub KoCountsDownToZeroOnceAndStops()
-                Dim alarm = Path.Combine(Application.StartupPath, "REP", "alarme 2.wav")
+        Dim alarm = Path.Combine(Application.StartupPath, "REP", "alarme 2.wav")
         Directory.CreateDirectory(Path.GetDirectoryName(alarm))
         If Not File.Exists(alarm) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "REP", "alarme 2.wav"), alarm)
         Ui.Run(Sub()
